@@ -206,8 +206,6 @@ Public Class Form1
                     Try
                         ' Both fields already parsed in the check above, so this Catch mainly
                         ' covers the arithmetic below failing.
-                        Dim BalCheckInt As Integer = CInt(txtYourPoints.Text)
-                        'Defines the value in a variable
                         Dim DepositAmt As Integer = CInt(txtDeposit.Text)
                         'Tries to see if it's an integer and will defeat the letter requirement for minimization
                         txtYourPoints.Text = CInt(txtYourPoints.Text) - DepositAmt
@@ -258,8 +256,6 @@ Public Class Form1
                 If removednegative.Contains("-") = False And removednegative.Contains(".") = False Then
                     'Makes it so you can only take out whole numbers aka no numbers that are negative or have a decimal point
                     Try
-                        Dim BalCheckInt As Integer = CInt(txtCurBal.Text)
-                        'Required for checking if the text field amt is an int which would defeat the user writing letters.
                         Dim WithdrawAmt As Integer = CInt(txtWithdraw.Text)
                         txtYourPoints.Text = CInt(txtYourPoints.Text) + WithdrawAmt
                         txtCurBal.Text = CInt(txtCurBal.Text) - WithdrawAmt
