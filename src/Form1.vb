@@ -199,9 +199,7 @@ Public Class Form1
             ' value past Integer range throws here and lands in the outer Catch.
             If CInt(txtDeposit.Text) <= CInt(txtYourPoints.Text) And CInt(txtYourPoints.Text) > 0 Then
                 'Checks to see that at least 1 point exists in txtyourpoints and if the amount exists in your points
-                Dim removednegative As String = txtDeposit.Text
-                'Re-declaration which is required 
-                If removednegative.Contains("-") = False And removednegative.Contains(".") = False Then
+                If txtDeposit.Text.Contains("-") = False And txtDeposit.Text.Contains(".") = False Then
                     'Checks for no "." or "-" values
                     Try
                         ' Both fields already parsed in the check above, so this Catch mainly
@@ -250,10 +248,7 @@ Public Class Form1
             If CInt(txtWithdraw.Text) <= CInt(txtCurBal.Text) And CInt(txtCurBal.Text) > 0 Then
                 'Checks to see that the text is less than the current balance field
 
-                Dim removednegative As String = txtWithdraw.Text
-                'Re-declaration required 
-
-                If removednegative.Contains("-") = False And removednegative.Contains(".") = False Then
+                If txtWithdraw.Text.Contains("-") = False And txtWithdraw.Text.Contains(".") = False Then
                     'Makes it so you can only take out whole numbers aka no numbers that are negative or have a decimal point
                     Try
                         Dim WithdrawAmt As Integer = CInt(txtWithdraw.Text)
